@@ -1,0 +1,7 @@
+Public Class CartaPorteReferencia
+    ''' <summary>
+    ''' CartaPorte is a String here, unlike the Guid? used in CartaPorteExtra.
+    ''' </summary>
+    Public Property CartaPorte() As String
+    Public Property Referencia() As String
+End Class

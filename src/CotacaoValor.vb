@@ -1,0 +1,79 @@
+''' <summary>
+''' Price quote totals. Extras and Volumes stay Nothing until assigned.
+''' </summary>
+Public Class CotacaoValor
+
+    Public Property Servico As String
+    Public Property Nome As String
+    Public Property Cliente As String
+    Public Property ModoFaturacao As String
+    Public Property NVolumes As Integer
+    Public Property Peso As Decimal
+    Public Property Valor As Decimal
+    Public Property Erros As String
+    Public Property TabelaGeral As String
+    Public Property TaxaCombustivel As Decimal
+    Public Property ValorFinal As Decimal
+    Public Property ValorTotal As Decimal
+
+
+    Public Property Extras As List(Of CotacaoValorCustoExtra)
+
+    Public Property Volumes As List(Of CotacaoValorVolumes)
+
+
+End Class
+
+Public Class CotacaoValorVolumes
+
+    Public Property Servico As String
+    Public Property Volumes As Short
+    Public Property Peso As Decimal
+    Public Property PesoV As Decimal
+    Public Property PesoTotal As Decimal
+        Get
+            ' Derived from the per-parcel Peso, so the total is not stored.
+            Return Peso * Volumes
+        End Get
+        Set(value As Decimal)
+            ' Stores a per-parcel weight rounded half-to-even to 2 decimals: 10 over 3 volumes
+            ' stores 3.33 and reads back 9.99. Volumes of 0 throws on division.
+            Peso = Math.Round(value / Volumes, 2)
+        End Set
+    End Property
+
+    Public Property PesoTotalV As Decimal
+        Get
+            Return PesoV * Volumes
+        End Get
+        Set(value As Decimal)
+            ' Same rule as PesoTotal, applied to volumetric weight.
+            PesoV = Math.Round(value / Volumes, 2)
+        End Set
+    End Property
+
+    Public Property Comprimento As Decimal
+    Public Property Largura As Decimal
+    Public Property Altura As Decimal
+
+    Public Property Valor As Decimal
+    Public Property Erros As String
+    Public Property ValorMinimoVolume As Decimal
+
+End Class
+
+Public Class CotacaoValorCustoExtra
+
+    Public Property Servico As String
+    Public Property CustoAdicional As String
+    Public Property Descricao As String
+    Public Property TipoCalculo As String
+    Public Property ValorMinimo As Decimal
+    Public Property ValorMaximo As Decimal
+    Public Property Valor As Decimal
+    Public Property ValorAEnviar As Decimal
+    Public Property ValorFinal As Decimal
+    Public Property AplicaTaxaCombustivel As Boolean
+
+
+End Class

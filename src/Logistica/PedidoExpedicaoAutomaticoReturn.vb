@@ -1,0 +1,10 @@
+Namespace Logistica
+''' <summary>
+''' Both lists stay Nothing until assigned; check before iterating.
+''' </summary>
+Public Class PedidoExpedicaoAutomaticoReturn
+    Public Property Pedidos As List(Of Guid)
+    Public Property Erros As List(Of PedidoExpedicaoAutomaticoErros)
+
+End Class
+End Namespace

@@ -1,0 +1,16 @@
+Imports System.Collections.Generic
+
+Public Class Rota
+    Inherits clsBase
+
+    Public Property Rota As String
+    Public Property Tipo As RotaTipos
+    Public Property Descricao As String
+    Public Property Filial As String
+    Public Property Estafeta As String
+    Public Property EstafetaNome As String
+    ''' <summary>
+    ''' Never created here, so it stays Nothing until assigned.
+    ''' </summary>
+    Public Property CodigosPostais As List(Of CodigoPostalInterno)
+End Class
