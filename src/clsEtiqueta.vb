@@ -46,12 +46,12 @@ Public Class clsEtiqueta
         End Set
     End Property
 
-    Private _Tipo As TipoEtiqueta
-    Property Tipo As TipoEtiqueta
+    Private _Tipo As EtiquetaInformacao
+    Property Tipo As EtiquetaInformacao
         Get
             Return _Tipo
         End Get
-        Set(ByVal value As TipoEtiqueta)
+        Set(ByVal value As EtiquetaInformacao)
             _Tipo = value
         End Set
     End Property

@@ -7,7 +7,7 @@ Public Class PackingListCaixas
     ''' </summary>
     Public Function Erros() As Boolean
         If Localizadores Is Nothing = True Then Return False
-        For Each loc In Localizadores
+        For Each loc As clsLocalizadorNCaixas In Localizadores
             If loc.NCaixas <> loc.Picadas Then Return True
         Next
         Return False

@@ -1,0 +1,4 @@
+Public Class CartaPorteAlertaFaturacao
+    Public Property Alerta() As Byte
+    Public Property AlertaDescricao() As String
+End Class

@@ -1,0 +1,4 @@
+Public Enum RotaTipos
+    [Recolha] = 0
+    [Entrega] = 1
+End Enum
