@@ -30,25 +30,31 @@ Public Class CotacaoValorVolumes
     Public Property Volumes As Short
     Public Property Peso As Decimal
     Public Property PesoV As Decimal
+    Private _PesoTotal As Decimal?
     Public Property PesoTotal As Decimal
         Get
-            ' Derived from the per-parcel Peso, so the total is not stored.
+            ' The total given is kept while Peso is still its share; else derived from Peso.
+            If _PesoTotal.HasValue AndAlso (Volumes = 0 OrElse Peso = Math.Round(_PesoTotal.Value / Volumes, 2)) Then Return _PesoTotal.Value
             Return Peso * Volumes
         End Get
         Set(value As Decimal)
-            ' Stores a per-parcel weight rounded half-to-even to 2 decimals: 10 over 3 volumes
-            ' stores 3.33 and reads back 9.99. Volumes of 0 throws on division.
-            Peso = Math.Round(value / Volumes, 2)
+            ' Also stores a per-parcel weight rounded half-to-even to 2 decimals: 10 over 3
+            ' volumes stores 3.33. With no volumes Peso is left as it is.
+            _PesoTotal = value
+            If Volumes <> 0 Then Peso = Math.Round(value / Volumes, 2)
         End Set
     End Property
 
+    Private _PesoTotalV As Decimal?
     Public Property PesoTotalV As Decimal
         Get
+            If _PesoTotalV.HasValue AndAlso (Volumes = 0 OrElse PesoV = Math.Round(_PesoTotalV.Value / Volumes, 2)) Then Return _PesoTotalV.Value
             Return PesoV * Volumes
         End Get
         Set(value As Decimal)
             ' Same rule as PesoTotal, applied to volumetric weight.
-            PesoV = Math.Round(value / Volumes, 2)
+            _PesoTotalV = value
+            If Volumes <> 0 Then PesoV = Math.Round(value / Volumes, 2)
         End Set
     End Property
 

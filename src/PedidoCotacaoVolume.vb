@@ -29,19 +29,22 @@ Public Class PedidoCotacaoVolume
         End Set
     End Property
 
+    Private _PesoTotal As Decimal?
     ''' <summary>
     ''' Peso total de todos os volumes
     ''' </summary>
     Public Property PesoTotal() As Decimal
         Get
-            ' Derived and not stored. For example, 3 volumes of 2.5 give 7.5.
+            ' The total given is kept while Peso is still its share; else derived from Peso. For
+            ' example, 3 volumes of 2.5 give 7.5.
+            If Me._PesoTotal.HasValue AndAlso (Me.Volumes = 0 OrElse Me.Peso = Math.Round(Me._PesoTotal.Value / Me.Volumes, 2)) Then Return Me._PesoTotal.Value
             Return Me.Peso * Me.Volumes
         End Get
         Set(ByVal value As Decimal)
-            ' Set Volumes first, because at zero the Decimal division throws
-            ' DivideByZeroException. Rounding to 2 places loses weight: 10 over 3 volumes stores
-            ' 3.33, so PesoTotal reads back 9.99. Midpoints round to even.
-            Me.Peso = Math.Round(value / Me.Volumes, 2)
+            ' Peso is rounded to 2 places, so 10 over 3 volumes stores 3.33 while PesoTotal reads
+            ' back 10. Midpoints round to even. With no volumes Peso is left as it is.
+            Me._PesoTotal = value
+            If Me.Volumes <> 0 Then Me.Peso = Math.Round(value / Me.Volumes, 2)
         End Set
     End Property
 

@@ -6,8 +6,9 @@ Public Class clsCliente_Cartas_Porte
             Return _Selecionada
         End Get
         Set(value As Boolean)
-            ' Cascades to every waybill in Cartas_Porte, so that list must not be set to Nothing.
+            ' Cascades to every waybill in Cartas_Porte, if there is a list.
             _Selecionada = value
+            If Cartas_Porte Is Nothing Then Return
 
             For Each csp As clsSCartas_Porte In Cartas_Porte
                 csp.Selecionada = value
@@ -33,7 +34,7 @@ Public Class clsCliente_Cartas_Porte
     ReadOnly Property Data As Date
         Get
 
-            If Cartas_Porte Is Nothing Then Return CDate("")
+            If Cartas_Porte Is Nothing Then Return Nothing
 
             ' Starting at Now gives the earliest waybill date but never a later one; an empty list
             ' returns Now.
@@ -52,7 +53,7 @@ Public Class clsCliente_Cartas_Porte
     ReadOnly Property Dias As Integer
         Get
             ' Whole calendar days since the earliest date; for example, three days ago gives 3.
-            Return DateDiff(DateInterval.Day, Me.Data, Now.Date)
+            Return DateDiff(DateInterval.Day, Me.Data.Date, Now.Date)
         End Get
     End Property
     ReadOnly Property AWBs As Integer

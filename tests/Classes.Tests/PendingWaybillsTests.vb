@@ -12,6 +12,8 @@ Public Class PendingWaybillsTests
         Assert.Equal(Today.AddDays(-3), cliente.Data)
         Assert.Equal(3, cliente.Dias)
         Assert.Equal(2, cliente.AWBs)
+        porRecolher.Data = Today.AddDays(-3).AddHours(10)
+        Assert.Equal(3, cliente.Dias)
     End Sub
 
     <Fact>
@@ -19,6 +21,9 @@ Public Class PendingWaybillsTests
         Dim cliente As New clsCliente_Cartas_Porte With {.Cartas_Porte = Nothing}
 
         Assert.Equal(0, cliente.AWBs)
+        Assert.Equal(Date.MinValue, cliente.Data)
+        cliente.Selecionada = True
+        Assert.True(cliente.Selecionada)
     End Sub
 
 End Class

@@ -10,14 +10,18 @@ Public Class QuoteWeightsTests
         volume.PesoTotal = 10D
 
         Assert.Equal(3.33D, volume.Peso)
-        Assert.Equal(9.99D, volume.PesoTotal)
+        Assert.Equal(10D, volume.PesoTotal)
+        volume.Peso = 2D
+        Assert.Equal(6D, volume.PesoTotal)
     End Sub
 
     <Fact>
-    Public Sub TotalWeightOverNoVolumesThrows()
+    Public Sub TotalWeightOverNoVolumesIsKept()
         Dim volume As New PedidoCotacaoVolume With {.Volumes = 0}
 
-        Assert.Throws(Of DivideByZeroException)(Sub() volume.PesoTotal = 10D)
+        volume.PesoTotal = 10D
+
+        Assert.Equal(10D, volume.PesoTotal)
     End Sub
 
     <Fact>
@@ -29,10 +33,11 @@ Public Class QuoteWeightsTests
 
         Assert.Equal(3.33D, volumes.Peso)
         Assert.Equal(6.67D, volumes.PesoV)
-        Assert.Equal(20.01D, volumes.PesoTotalV)
-        Dim semVolumes As New CotacaoValorVolumes()
-        Assert.Throws(Of DivideByZeroException)(Sub() semVolumes.PesoTotal = 1D)
-        Assert.Throws(Of DivideByZeroException)(Sub() semVolumes.PesoTotalV = 1D)
+        Assert.Equal(10D, volumes.PesoTotal)
+        Assert.Equal(20D, volumes.PesoTotalV)
+        Dim semVolumes As New CotacaoValorVolumes With {.PesoTotal = 1D, .PesoTotalV = 2D}
+        Assert.Equal(1D, semVolumes.PesoTotal)
+        Assert.Equal(2D, semVolumes.PesoTotalV)
     End Sub
 
 End Class
