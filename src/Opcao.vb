@@ -2,9 +2,9 @@ Public Class Opcao
     Private _Opcao As String
 
     ''' <summary>
-    ''' q reads and writes the private _Opcao field, its only storage.
+    ''' Opcao reads and writes the private _Opcao field, its only storage.
     ''' </summary>
-    Public Property q As String
+    Public Property Opcao As String
         Get
             Return _Opcao
         End Get

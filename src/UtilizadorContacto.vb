@@ -4,7 +4,7 @@ Public Class UtilizadorContacto
     ''' <summary>
     ''' Plain get/set over _UtilizadorContacto with no checks. An unset value reads as Guid.Empty.
     ''' </summary>
-    Public Property z() As Guid
+    Public Property UtilizadorContacto() As Guid
         Get
             Return _UtilizadorContacto
         End Get

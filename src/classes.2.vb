@@ -36,7 +36,7 @@ End Class
 
 Public Class Entidade
     Inherits clsBase
-    Public Property n() As Nullable(Of Guid)
+    Public Property Entidade() As Nullable(Of Guid)
     Public Property Tipo() As TiposEntidade
     Public Property Codigo() As String
     Public Property Nome() As String
